@@ -1,0 +1,42 @@
+''' <summary>
+''' A return of items of one purchase. Simpan writes the lines that have a quantity and moves the
+''' stock and cash of the return's date.
+''' </summary>
+Public Class FrmReturBrg
+
+    Private Sub FrmReturBrg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        isi_combo(ComboBox1, "SELECT no_pembelian FROM " & tblbeli & " ORDER BY tanggal_beli DESC")
+    End Sub
+
+    ''' <summary>
+    ''' Lists the purchase's lines; the user types the quantity to return in the last column.
+    ''' </summary>
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        tampil_grid(DataGridView1, "SELECT " & tblbelidetail & ".kode_barang, nama_barang, jumlah_beli, " & tblbelidetail & ".harga_beli, 0 AS jumlah_retur FROM " & _
+                    tblbelidetail & jointbl(tblbarang, tblbelidetail, "kode_barang") & " WHERE no_pembelian=@0", ComboBox1.Text)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim baris = DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Val(r.Cells(4).Value) > 0).ToList()
+        If Trim(TextBox1.Text) = "" Or ComboBox1.Text = "" Or baris.Count = 0 Then
+            MsgBox("No retur, no pembelian dan jumlah retur harus diisi")
+            Exit Sub
+        End If
+        If ambil("SELECT COUNT(*) FROM " & tblretur & " WHERE no_retur=@0", Trim(TextBox1.Text)) > 0 Then
+            MsgBox("No retur sudah ada")
+            Exit Sub
+        End If
+        Dim tgl As Date = DateTimePicker1.Value.Date
+        Dim nilai As Decimal = 0
+        jalankan("INSERT INTO " & tblretur & " VALUES (@0, @1, @2)", Trim(TextBox1.Text), ComboBox1.Text, tgl)
+        For Each r As DataGridViewRow In baris
+            jalankan("INSERT INTO " & tblreturdetail & " VALUES (@0, @1, @2)", Trim(TextBox1.Text), r.Cells(0).Value, Val(r.Cells(4).Value))
+            ubah_stok(tgl, r.Cells(0).Value, 0, Val(r.Cells(4).Value))
+            nilai += Val(r.Cells(4).Value) * r.Cells(3).Value
+        Next
+        ubah_kas(tgl, 0, nilai, 0)
+        TextBox1.Clear()
+        ComboBox1_SelectedIndexChanged(sender, e)
+    End Sub
+
+End Class
