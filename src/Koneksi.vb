@@ -97,7 +97,11 @@ Module Koneksi
     Sub simpan_tabel(ByVal dgv As DataGridView, ByVal da As MySqlDataAdapter)
         Dim dt As DataTable = dgv.DataSource
         dgv.EndEdit()
-        dgv.BindingContext(dt).EndCurrentEdit()
+        If dgv.CurrentRow IsNot Nothing AndAlso Not dgv.CurrentRow.IsNewRow Then dgv.BindingContext(dt).EndCurrentEdit()
+        ' Mono's grid can leave blank rows behind where the user clicked into its new row.
+        For Each r As DataRow In dt.Select("", "", DataViewRowState.Added)
+            If r.ItemArray.All(Function(v) Trim(v.ToString) = "") Then r.Delete()
+        Next
         For Each r As DataRow In dt.Rows
             If r.RowState <> DataRowState.Deleted AndAlso Trim(r(0).ToString) = "" Then
                 MsgBox("Kode harus diisi")
@@ -116,7 +120,7 @@ Module Koneksi
     ''' </summary>
     Sub hapus_tabel(ByVal dgv As DataGridView, ByVal da As MySqlDataAdapter)
         If dgv.CurrentRow Is Nothing OrElse dgv.CurrentRow.IsNewRow Then Exit Sub
-        dgv.Rows.Remove(dgv.CurrentRow)
+        CType(dgv.CurrentRow.DataBoundItem, DataRowView).Delete()
         simpan_tabel(dgv, da)
     End Sub
 
