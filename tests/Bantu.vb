@@ -11,13 +11,13 @@ Module Bantu
     End Function
 
     ''' <summary>
-    ''' Closes the main window, empties every table of the test database, puts back the seeds and
+    ''' Disposes every form, so that each test starts from new ones, empties every table of the test database, puts back the seeds and
     ''' two items and a supplier, and logs in as the seeded user.
     ''' </summary>
     Sub Siapkan()
         TAS.My.MySettings.Default.dbName = "tas_test"
-        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If frm.Name = "FrmMenuUtama" Then frm.Close()
+        For Each p In F.GetType().GetProperties().Where(Function(x) x.PropertyType.IsSubclassOf(GetType(Form)))
+            p.SetValue(F, Nothing)
         Next
         For Each t In {"tbluser", "tblsatuan", "tbljenis", "tblmerek", "tblbarang", "tblsupplier", "tblpegawai", "tblpelanggan", "tblbeli", _
                        "tblbelidetail", "tblretur", "tblreturdetail", "tbljual", "tbljualdetail", "tblstok", "tblkas"}
@@ -35,6 +35,30 @@ Module Bantu
         F.FrmMasuk.TextBox1.Text = id
         F.FrmMasuk.TextBox2.Text = pw
         F.FrmMasuk.Button1.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Buys 3 x B001 at its harga_beli and 2 x B002 at a changed price, with 10% ppn and 5% pot.
+    ''' </summary>
+    Sub Beli(ByVal no As String, ByVal tgl As Date)
+        F.FrmMenuUtama.PembelianBarangToolStripMenuItem.PerformClick()
+        With F.FrmPembelianBrg
+            .TextBox1.Text = no
+            .ComboBox1.SelectedItem = "S001"
+            .DateTimePicker1.Value = tgl
+            .TextBox2.Text = "10"
+            .TextBox3.Text = "5"
+            .ComboBox2.SelectedItem = "B001"
+            Assert.Equal(10000D, CDec(.TextBox5.Text))
+            .TextBox4.Text = "3"
+            .Button1.PerformClick()
+            .ComboBox2.SelectedItem = "B002"
+            .TextBox4.Text = "2"
+            .TextBox5.Text = "7500"
+            .Button1.PerformClick()
+            Assert.Equal(Format(47250D, "#,0.00"), .Label10.Text)
+            Assert.Empty(Pesan(Sub() .Button2.PerformClick()))
+        End With
     End Sub
 
     ''' <summary>
@@ -56,6 +80,14 @@ Module Bantu
     End Function
 
     ''' <summary>
+    ''' Clicks a cell of a grid, as the user does.
+    ''' </summary>
+    Sub Klik(ByVal dgv As DataGridView, ByVal baris As Integer)
+        dgv.CurrentCell = dgv(1, baris)
+        dgv.GetType().GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New DataGridViewCellEventArgs(1, baris)})
+    End Sub
+
+    ''' <summary>
     ''' Runs the step, closing each message box it opens, and returns their texts.
     ''' </summary>
     Function Pesan(ByVal langkah As Action) As List(Of String)
@@ -70,8 +102,11 @@ Module Bantu
                                Next
                            End Sub
         t.Start()
-        langkah()
-        t.Stop()
+        Try
+            langkah()
+        Finally
+            t.Stop()
+        End Try
         Return teks
     End Function
 
@@ -92,8 +127,11 @@ Module Bantu
                                dlg.Close()
                            End Sub
         t.Start()
-        buka()
-        t.Stop()
+        Try
+            buka()
+        Finally
+            t.Stop()
+        End Try
         If galat IsNot Nothing Then Throw New Exception("in the dialog", galat)
     End Sub
 
