@@ -251,29 +251,31 @@ Public Class FrmRiwayatTransaksi
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim dtp As New DateTimePicker
-        FrmMenuUtama.ambil_form(FrmLaporan)
         FrmLaporan.TextBox2.Text = "1"
         If TextBox1.Text = 1 Then
             FrmLaporan.TextBox1.Text = dg(1, dg.CurrentCell.RowIndex).Value
         ElseIf TextBox1.Text = 2 Then
             FrmLaporan.TextBox1.Text = dg2(1, dg2.CurrentCell.RowIndex).Value
         ElseIf TextBox1.Text = 3 Then
-            dtp.Text = dg3(1, dg3.CurrentRow.Index).Value
+            dtp.Value = CDate(dg3(1, dg3.CurrentRow.Index).Value)
             FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "MMM-yy")
         ElseIf TextBox1.Text = 4 Then
-            dtp.Text = dg7(1, dg7.CurrentRow.Index).Value
+            dtp.Value = CDate(dg7(1, dg7.CurrentRow.Index).Value)
             FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "dd-MMM-yy")
         ElseIf TextBox1.Text = 5 Then
-            dtp.Text = dg7(1, dg7.CurrentRow.Index).Value
+            dtp.Value = CDate(dg7(1, dg7.CurrentRow.Index).Value)
             FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "dd-MMM-yy")
         ElseIf TextBox1.Text = 6 Then
             If RadioButton1.Checked = True Then
-                dtp.Text = dg8(2, dg8.CurrentRow.Index).Value
+                dtp.Value = CDate(dg8(2, dg8.CurrentRow.Index).Value)
                 FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "MMM-yy")
             Else
                 FrmLaporan.TextBox1.Text = dg9(1, dg9.CurrentRow.Index).Value
             End If
         End If
+        ' Hosting FrmLaporan takes this form out of Panel2, which under Mono moves every grid's
+        ' current row back to the first; so the key is read before.
+        FrmMenuUtama.ambil_form(FrmLaporan)
         Try
             FrmLaporan.printlaporan()
         Catch ex As Exception
