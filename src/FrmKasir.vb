@@ -4,7 +4,12 @@
 ''' </summary>
 Public Class FrmKasir
 
-    Private Sub FrmKasir_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    ''' <summary>
+    ''' The lists are filled each time the main window hosts this form, so they hold what was
+    ''' entered on other screens since.
+    ''' </summary>
+    Private Sub FrmKasir_ParentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ParentChanged
+        If Me.Parent Is Nothing Then Exit Sub
         isi_combo(ComboBox1, "SELECT kode_pelanggan FROM " & tblpelanggan & " ORDER BY kode_pelanggan")
     End Sub
 

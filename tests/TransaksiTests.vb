@@ -6,6 +6,8 @@ Public Class TransaksiTests
 
     <Fact>
     Sub Pembelian_lalu_retur_menggerakkan_stok_dan_kas()
+        ' Opened before the purchase, the return screen still lists it when opened again.
+        F.FrmMenuUtama.PengembalianBarangToolStripMenuItem.PerformClick()
         Beli("N001", #12/1/2026#)
         Assert.Equal("S001|2026-12-01|10|5", Baris("SELECT kode_supplier, tanggal_beli, ppn, pot FROM tblbeli WHERE no_pembelian='N001'"))
         Assert.Equal("3|10000.00", Baris("SELECT jumlah_beli, harga_beli FROM tblbelidetail WHERE kode_barang='B001'"))
