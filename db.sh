@@ -7,6 +7,7 @@ D=${TAS_DB_DIR:-/tmp/tas-mariadb}
 sql="mariadb --socket=$D/run/mysqld.sock -u root"
 if ! mariadb-admin --socket=$D/run/mysqld.sock ping >/dev/null 2>&1; then
   mkdir -p $D/data $D/run
+  chmod 755 $D
   chown mysql:mysql $D/data $D/run
   [ -d $D/data/mysql ] || mariadb-install-db --no-defaults --user=mysql --datadir=$D/data --skip-test-db >/dev/null
   /usr/sbin/mariadbd --no-defaults --user=mysql --datadir=$D/data --socket=$D/run/mysqld.sock \
