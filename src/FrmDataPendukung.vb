@@ -4,7 +4,6 @@
 ''' </summary>
 Public Class FrmDataPendukung
 
-    Dim da As MySqlDataAdapter
 
     ''' <summary>
     ''' The dialog is shown again and again with another caption, so the list is loaded each time
@@ -14,20 +13,20 @@ Public Class FrmDataPendukung
         If Me.Visible = False Then Exit Sub
         Select Case Me.Text
             Case "Satuan Barang"
-                da = isi_tabel(DataGridView1, "tblsatuan")
+                isi_tabel(DataGridView1, "tblsatuan")
             Case "Jenis Barang"
-                da = isi_tabel(DataGridView1, "tbljenis")
+                isi_tabel(DataGridView1, "tbljenis")
             Case "Merek Barang"
-                da = isi_tabel(DataGridView1, "tblmerek")
+                isi_tabel(DataGridView1, "tblmerek")
         End Select
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        simpan_tabel(DataGridView1, da)
+        simpan_tabel(DataGridView1)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        hapus_tabel(DataGridView1, da)
+        hapus_tabel(DataGridView1)
     End Sub
 
 End Class

@@ -4,7 +4,6 @@
 Public Class FrmMasterData
 
     Dim tabel As String
-    Dim da As MySqlDataAdapter
 
     ''' <summary>
     ''' Picks the table and the caption from the code in TextBox2.
@@ -27,15 +26,15 @@ Public Class FrmMasterData
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        da = isi_tabel(DataGridView1, tabel)
+        isi_tabel(DataGridView1, tabel)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        simpan_tabel(DataGridView1, da)
+        simpan_tabel(DataGridView1)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        hapus_tabel(DataGridView1, da)
+        hapus_tabel(DataGridView1)
     End Sub
 
 End Class

@@ -79,49 +79,65 @@ Module Koneksi
     End Sub
 
     ''' <summary>
-    ''' Loads a whole table into a grid where its rows are added, changed and deleted; the adapter
-    ''' returned writes those changes back through simpan_tabel.
+    ''' Loads a whole table into a grid, a column for each field, where the user adds, changes and
+    ''' deletes rows. Each loaded row keeps its code in Tag, so that a changed code still finds its
+    ''' record.
     ''' </summary>
-    Function isi_tabel(ByVal dgv As DataGridView, ByVal tbl As String) As MySqlDataAdapter
-        Dim dt As New DataTable
-        isi_tabel = New MySqlDataAdapter(perintah("SELECT * FROM " & tbl, New Object() {}))
-        Dim cb As New MySqlCommandBuilder(isi_tabel)
-        isi_tabel.Fill(dt)
-        dgv.DataSource = dt
-    End Function
-
-    ''' <summary>
-    ''' Writes the grid's changes to its table. A row with an empty code (the first column) stops
-    ''' the save with a message, and nothing is written.
-    ''' </summary>
-    Sub simpan_tabel(ByVal dgv As DataGridView, ByVal da As MySqlDataAdapter)
-        Dim dt As DataTable = dgv.DataSource
-        dgv.EndEdit()
-        If dgv.CurrentRow IsNot Nothing AndAlso Not dgv.CurrentRow.IsNewRow Then dgv.BindingContext(dt).EndCurrentEdit()
-        ' Mono's grid can leave blank rows behind where the user clicked into its new row.
-        For Each r As DataRow In dt.Select("", "", DataViewRowState.Added)
-            If r.ItemArray.All(Function(v) Trim(v.ToString) = "") Then r.Delete()
+    Sub isi_tabel(ByVal dgv As DataGridView, ByVal tbl As String)
+        dgv.Tag = tbl
+        dgv.Rows.Clear()
+        dgv.Columns.Clear()
+        Call cari("SELECT * FROM " & tbl)
+        For i As Integer = 0 To dr.FieldCount - 1
+            dgv.Columns.Add(dr.GetName(i), dr.GetName(i))
         Next
-        For Each r As DataRow In dt.Rows
-            If r.RowState <> DataRowState.Deleted AndAlso Trim(r(0).ToString) = "" Then
-                MsgBox("Kode harus diisi")
-                Exit Sub
-            End If
-        Next
-        Try
-            da.Update(dt)
-        Catch ex As MySqlException
-            MsgBox(ex.Message)
-        End Try
+        Do While dr.Read = True
+            Dim kolom(dr.FieldCount - 1) As Object
+            dr.GetValues(kolom)
+            dgv.Rows(dgv.Rows.Add(kolom)).Tag = kolom(0)
+        Loop
+        dr.Close()
     End Sub
 
     ''' <summary>
-    ''' Deletes the grid's current row from its table.
+    ''' Writes the grid's rows to its table: a loaded row updates its record, a new one is added and
+    ''' a blank one (Mono's grid leaves them where the user clicked into its new row) is passed over.
+    ''' A row with an empty code (the first column) stops the save with a message, and nothing is
+    ''' written.
     ''' </summary>
-    Sub hapus_tabel(ByVal dgv As DataGridView, ByVal da As MySqlDataAdapter)
+    Sub simpan_tabel(ByVal dgv As DataGridView)
+        dgv.EndEdit()
+        Dim baris = dgv.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow AndAlso _
+            r.Cells.Cast(Of DataGridViewCell).Any(Function(c) Trim(Convert.ToString(c.Value)) <> "")).ToList()
+        If baris.Any(Function(r) Trim(Convert.ToString(r.Cells(0).Value)) = "") Then
+            MsgBox("Kode harus diisi")
+            Exit Sub
+        End If
+        Dim kolom = dgv.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name).ToList()
+        Dim isi As String = String.Join(", ", kolom.Select(Function(c, i) c & "=@" & i))
+        Try
+            For Each r In baris
+                Dim nilai = r.Cells.Cast(Of DataGridViewCell).Select(Function(c) If(Trim(Convert.ToString(c.Value)) = "", DBNull.Value, c.Value)).ToList()
+                If r.Tag Is Nothing Then
+                    jalankan("INSERT INTO " & dgv.Tag & " SET " & isi, nilai.ToArray())
+                Else
+                    nilai.Add(r.Tag)
+                    jalankan("UPDATE " & dgv.Tag & " SET " & isi & " WHERE " & kolom(0) & "=@" & kolom.Count, nilai.ToArray())
+                End If
+            Next
+        Catch ex As MySqlException
+            MsgBox(ex.Message)
+        End Try
+        isi_tabel(dgv, dgv.Tag)
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the grid's current row, and its record when it has one.
+    ''' </summary>
+    Sub hapus_tabel(ByVal dgv As DataGridView)
         If dgv.CurrentRow Is Nothing OrElse dgv.CurrentRow.IsNewRow Then Exit Sub
-        CType(dgv.CurrentRow.DataBoundItem, DataRowView).Delete()
-        simpan_tabel(dgv, da)
+        If dgv.CurrentRow.Tag IsNot Nothing Then jalankan("DELETE FROM " & dgv.Tag & " WHERE " & dgv.Columns(0).Name & "=@0", dgv.CurrentRow.Tag)
+        dgv.Rows.Remove(dgv.CurrentRow)
     End Sub
 
     ''' <summary>

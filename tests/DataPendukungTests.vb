@@ -12,8 +12,8 @@ Public Class DataPendukungTests
                Sub()
                    Assert.Equal("Satuan Barang", dlg.Text)
                    Assert.Empty(Kolom(dlg.DataGridView1, 0))
-                   CType(dlg.DataGridView1.DataSource, DataTable).Rows.Add("KG", "Kilogram")
-                   CType(dlg.DataGridView1.DataSource, DataTable).Rows.Add("LT", "Liter")
+                   dlg.DataGridView1.Rows.Add("KG", "Kilogram")
+                   dlg.DataGridView1.Rows.Add("LT", "Liter")
                    dlg.Button1.PerformClick()
                End Sub)
         Dialog(dlg, Sub() F.FrmMenuUtama.JenisBarangToolStripMenuItem.PerformClick(),
@@ -33,7 +33,7 @@ Public Class DataPendukungTests
         Dim teks As List(Of String) = Nothing
         Dialog(F.FrmDataPendukung, Sub() F.FrmMenuUtama.MerekBarangToolStripMenuItem.PerformClick(),
                Sub()
-                   CType(F.FrmDataPendukung.DataGridView1.DataSource, DataTable).Rows.Add(" ", "Tanpa Kode")
+                   F.FrmDataPendukung.DataGridView1.Rows.Add(" ", "Tanpa Kode")
                    teks = Pesan(Sub() F.FrmDataPendukung.Button1.PerformClick())
                End Sub)
         Assert.Equal({"Kode harus diisi"}, teks)

@@ -25,15 +25,16 @@ Public Class MasterDataTests
     Sub Barang_ditambah_diubah_dan_dihapus()
         F.FrmMenuUtama.DataBarangToolStripMenuItem.PerformClick()
         With F.FrmMasterData
-            CType(.DataGridView1.DataSource, DataTable).Rows.Add("B003", "Minyak", "LT", "J1", "M2", 14000, 16000)
+            .DataGridView1.Rows.Add("B003", "Minyak", "LT", "J1", "M2", 14000, 16000)
             ' A blank row, as Mono's grid leaves where the user clicked into its new row, is passed over.
-            CType(.DataGridView1.DataSource, DataTable).Rows.Add()
+            .DataGridView1.Rows.Add()
             .DataGridView1(1, 0).Value = "Beras Pandan"
+            .DataGridView1(0, 1).Value = "B004"
             Assert.Empty(Pesan(Sub() .Button1.PerformClick()))
             .Button4.PerformClick()
-            Assert.Equal({"B001", "B002", "B003"}, Kolom(.DataGridView1, 0))
+            Assert.Equal({"B001", "B003", "B004"}, Kolom(.DataGridView1, 0))
             Assert.Equal("Beras Pandan", Kolom(.DataGridView1, 1)(0))
-            .DataGridView1.CurrentCell = .DataGridView1(0, 1)
+            .DataGridView1.CurrentCell = .DataGridView1(0, 2)
             .Button2.PerformClick()
             .Button4.PerformClick()
             Assert.Equal({"B001", "B003"}, Kolom(.DataGridView1, 0))
@@ -45,8 +46,8 @@ Public Class MasterDataTests
     Sub Kode_kosong_ditolak()
         F.FrmMenuUtama.DataSupplierToolStripMenuItem.PerformClick()
         With F.FrmMasterData
-            CType(.DataGridView1.DataSource, DataTable).Rows.Add("S002", "Toko Baru")
-            CType(.DataGridView1.DataSource, DataTable).Rows.Add("", "Tanpa Kode")
+            .DataGridView1.Rows.Add("S002", "Toko Baru")
+            .DataGridView1.Rows.Add("", "Tanpa Kode")
             Assert.Equal({"Kode harus diisi"}, Pesan(Sub() .Button1.PerformClick()))
         End With
         Assert.Equal("1", Baris("SELECT COUNT(*) FROM tblsupplier"))
