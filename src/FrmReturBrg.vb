@@ -5,7 +5,7 @@
 Public Class FrmReturBrg
 
     ''' <summary>
-    ''' The lists are filled each time the main window hosts this form, so they hold what was
+    ''' The list is filled each time the main window hosts this form, so it holds what was
     ''' entered on other screens since.
     ''' </summary>
     Private Sub FrmReturBrg_ParentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ParentChanged
