@@ -4,7 +4,6 @@
 ''' </summary>
 Public Class FrmDataPendukung
 
-
     ''' <summary>
     ''' The dialog is shown again and again with another caption, so the list is loaded each time
     ''' it becomes visible.

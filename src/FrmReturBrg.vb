@@ -27,17 +27,19 @@ Public Class FrmReturBrg
             MsgBox("No retur, no pembelian dan jumlah retur harus diisi")
             Exit Sub
         End If
-        If ambil("SELECT COUNT(*) FROM " & tblretur & " WHERE no_retur=@0", Trim(TextBox1.Text)) > 0 Then
+        Dim nomor As String = Trim(TextBox1.Text)
+        If ambil("SELECT COUNT(*) FROM " & tblretur & " WHERE no_retur=@0", nomor) > 0 Then
             MsgBox("No retur sudah ada")
             Exit Sub
         End If
         Dim tgl As Date = DateTimePicker1.Value.Date
         Dim nilai As Decimal = 0
-        jalankan("INSERT INTO " & tblretur & " VALUES (@0, @1, @2)", Trim(TextBox1.Text), ComboBox1.Text, tgl)
+        jalankan("INSERT INTO " & tblretur & " VALUES (@0, @1, @2)", nomor, ComboBox1.Text, tgl)
         For Each r As DataGridViewRow In baris
-            jalankan("INSERT INTO " & tblreturdetail & " VALUES (@0, @1, @2)", Trim(TextBox1.Text), r.Cells(0).Value, Val(r.Cells(4).Value))
-            ubah_stok(tgl, r.Cells(0).Value, 0, Val(r.Cells(4).Value))
-            nilai += Val(r.Cells(4).Value) * r.Cells(3).Value
+            Dim jumlah As Integer = Val(r.Cells(4).Value)
+            jalankan("INSERT INTO " & tblreturdetail & " VALUES (@0, @1, @2)", nomor, r.Cells(0).Value, jumlah)
+            ubah_stok(tgl, r.Cells(0).Value, 0, jumlah)
+            nilai += jumlah * r.Cells(3).Value
         Next
         ubah_kas(tgl, 0, nilai, 0)
         TextBox1.Clear()
