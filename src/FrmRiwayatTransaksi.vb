@@ -157,6 +157,7 @@ Public Class FrmRiwayatTransaksi
     Sub bukals(ByVal qq As Integer, ByVal ss As String)
         Me.Text = ss
         TextBox1.Text = qq
+        dg4.Rows.Clear()
         dg5.Rows.Clear()
         dg6.Rows.Clear()
         dg7.Rows.Clear()
@@ -247,36 +248,37 @@ Public Class FrmRiwayatTransaksi
     ''' <summary>
     ''' Passes the report key to FrmLaporan.TextBox1. Modes 1 and 2 pass the document number, 3 a
     ''' month as MMM-yy, and 4 and 5 a day as dd-MMM-yy. Mode 6 passes a month or a customer code,
-    ''' depending on the radio buttons. Only the print call is inside the Try.
+    ''' depending on the radio buttons. An empty list has no row to read, so the Try starts before the
+    ''' key is read.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim dtp As New DateTimePicker
-        FrmLaporan.TextBox2.Text = "1"
-        If TextBox1.Text = 1 Then
-            FrmLaporan.TextBox1.Text = dg(1, dg.CurrentCell.RowIndex).Value
-        ElseIf TextBox1.Text = 2 Then
-            FrmLaporan.TextBox1.Text = dg2(1, dg2.CurrentCell.RowIndex).Value
-        ElseIf TextBox1.Text = 3 Then
-            dtp.Value = CDate(dg3(1, dg3.CurrentRow.Index).Value)
-            FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "MMM-yy")
-        ElseIf TextBox1.Text = 4 Then
-            dtp.Value = CDate(dg7(1, dg7.CurrentRow.Index).Value)
-            FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "dd-MMM-yy")
-        ElseIf TextBox1.Text = 5 Then
-            dtp.Value = CDate(dg7(1, dg7.CurrentRow.Index).Value)
-            FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "dd-MMM-yy")
-        ElseIf TextBox1.Text = 6 Then
-            If RadioButton1.Checked = True Then
-                dtp.Value = CDate(dg8(2, dg8.CurrentRow.Index).Value)
-                FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "MMM-yy")
-            Else
-                FrmLaporan.TextBox1.Text = dg9(1, dg9.CurrentRow.Index).Value
-            End If
-        End If
-        ' Hosting FrmLaporan takes this form out of Panel2, which under Mono moves every grid's
-        ' current row back to the first; so the key is read before.
-        FrmMenuUtama.ambil_form(FrmLaporan)
         Try
+            FrmLaporan.TextBox2.Text = "1"
+            If TextBox1.Text = 1 Then
+                FrmLaporan.TextBox1.Text = dg(1, dg.CurrentCell.RowIndex).Value
+            ElseIf TextBox1.Text = 2 Then
+                FrmLaporan.TextBox1.Text = dg2(1, dg2.CurrentCell.RowIndex).Value
+            ElseIf TextBox1.Text = 3 Then
+                dtp.Value = CDate(dg3(1, dg3.CurrentRow.Index).Value)
+                FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "MMM-yy")
+            ElseIf TextBox1.Text = 4 Then
+                dtp.Value = CDate(dg7(1, dg7.CurrentRow.Index).Value)
+                FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "dd-MMM-yy")
+            ElseIf TextBox1.Text = 5 Then
+                dtp.Value = CDate(dg7(1, dg7.CurrentRow.Index).Value)
+                FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "dd-MMM-yy")
+            ElseIf TextBox1.Text = 6 Then
+                If RadioButton1.Checked = True Then
+                    dtp.Value = CDate(dg8(2, dg8.CurrentRow.Index).Value)
+                    FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "MMM-yy")
+                Else
+                    FrmLaporan.TextBox1.Text = dg9(1, dg9.CurrentRow.Index).Value
+                End If
+            End If
+            ' Hosting FrmLaporan takes this form out of Panel2, which under Mono moves every grid's
+            ' current row back to the first; so the key is read before.
+            FrmMenuUtama.ambil_form(FrmLaporan)
             FrmLaporan.printlaporan()
         Catch ex As Exception
             MsgBox(ex.Message)

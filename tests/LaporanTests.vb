@@ -59,6 +59,9 @@ Public Class LaporanTests
         Klik(R.dg7, 1)
         Assert.Equal({"B001"}, Kolom(R.dg4, 1))
         Assert.Equal({"2"}, Kolom(R.dg4, 7))
+        ' Opened again, no date is picked yet, so no stock lines show.
+        F.FrmMenuUtama.StokToolStripMenuItem.PerformClick()
+        Assert.Empty(Kolom(R.dg4, 1))
         F.FrmMenuUtama.HarianToolStripMenuItem.PerformClick()
         Klik(R.dg7, 0)
         Assert.Equal({"J000001"}, Kolom(R.dg5, 0))
@@ -104,6 +107,10 @@ Public Class LaporanTests
         teks = Cetak(F.FrmMenuUtama.BulananToolStripMenuItem, R.dg9, 0)
         Assert.StartsWith("UMUM|", teks)
         Assert.Contains("J000001 B001 Beras 2 " & N(12000), teks)
+        ' Cetak on an empty list shows a message, and the program goes on.
+        jalankan("DELETE FROM tblretur")
+        F.FrmMenuUtama.ReturToolStripMenuItem.PerformClick()
+        Assert.Single(Pesan(Sub() R.Button2.PerformClick()))
     End Sub
 
 End Class
