@@ -22,6 +22,7 @@ Public Class MasukTests
     Sub Login_salah_tetap_di_FrmMasuk()
         F.FrmMenuUtama.Close()
         Assert.Equal({"User ID atau password salah"}, Pesan(Sub() Masuk("admin", "salah")))
+        Assert.Equal({"User ID atau password salah"}, Pesan(Sub() Masuk("admin", "ADMIN")))
         Assert.Equal({"User ID atau password salah"}, Pesan(Sub() Masuk("", "")))
         Assert.True(F.FrmMasuk.Visible)
         Assert.False(Application.OpenForms.Cast(Of Form).Any(Function(frm) frm.Name = "FrmMenuUtama"))
