@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Starts MariaDB on 127.0.0.1:3306 unless it already answers, then makes each database named
-# (default: tas) with the user tas/tas and loads src/tas.sql into it.
+# (default: tas) with the user tas/tas and loads src/tas.sql into each one that is new, so that a
+# seed deleted since does not come back.
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
 D=${TAS_DB_DIR:-/tmp/tas-mariadb}
@@ -19,8 +20,9 @@ if ! mariadb-admin --socket=$D/run/mysqld.sock ping >/dev/null 2>&1; then
   done
 fi
 for db in ${@:-tas}; do
+  ada=$($sql -N -e "SHOW DATABASES LIKE '$db'")
   $sql -e "CREATE DATABASE IF NOT EXISTS $db;
     CREATE USER IF NOT EXISTS 'tas'@'127.0.0.1' IDENTIFIED BY 'tas'; GRANT ALL ON $db.* TO 'tas'@'127.0.0.1';
     CREATE USER IF NOT EXISTS 'tas'@'localhost' IDENTIFIED BY 'tas'; GRANT ALL ON $db.* TO 'tas'@'localhost';"
-  $sql $db < "$here/src/tas.sql"
+  [ -n "$ada" ] || $sql $db < "$here/src/tas.sql"
 done
