@@ -39,6 +39,10 @@ Public Class FrmKasir
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If ComboBox1.Text = "" Then
+            MsgBox("Pelanggan harus diisi")
+            Exit Sub
+        End If
         If DataGridView1.Rows.Count = 0 Then
             MsgBox("Belum ada barang")
             Exit Sub

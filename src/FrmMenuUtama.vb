@@ -152,7 +152,7 @@ Public Class FrmMenuUtama
         ambil_form(FrmKasir)
 
         ' Index 0 needs at least one item in ComboBox1, or the assignment throws.
-        FrmKasir.ComboBox1.SelectedIndex = 0
+        If FrmKasir.ComboBox1.Items.Count > 0 Then FrmKasir.ComboBox1.SelectedIndex = 0
 
         FrmKasir.Label4.Text = My.Settings.NamaToko
         FrmKasir.Label5.Text = My.Settings.Alamat

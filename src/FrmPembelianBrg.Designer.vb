@@ -166,6 +166,7 @@ Partial Class FrmPembelianBrg
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.DataGridView1.Location = New System.Drawing.Point(10, 130)
         Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.Size = New System.Drawing.Size(736, 330)
         Me.DataGridView1.TabIndex = 9
         '

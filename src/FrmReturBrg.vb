@@ -14,11 +14,15 @@ Public Class FrmReturBrg
     End Sub
 
     ''' <summary>
-    ''' Lists the purchase's lines; the user types the quantity to return in the last column.
+    ''' Lists the purchase's lines; the user types the quantity to return in the last column, the
+    ''' only one that can be edited.
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         tampil_grid(DataGridView1, "SELECT " & tblbelidetail & ".kode_barang, nama_barang, jumlah_beli, " & tblbelidetail & ".harga_beli, 0 AS jumlah_retur FROM " & _
                     tblbelidetail & jointbl(tblbarang, tblbelidetail, "kode_barang") & " WHERE no_pembelian=@0", ComboBox1.Text)
+        For Each c As DataGridViewColumn In DataGridView1.Columns
+            c.ReadOnly = c.Index < 4
+        Next
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -159,13 +159,14 @@ Module Koneksi
 
     ''' <summary>
     ''' Moves an item's stock row of the given day. A missing row starts from the item's latest
-    ''' stok_akhir before that day (0 if none).
+    ''' stok_akhir before that day (0 if none); the item's rows of later days move by as much.
     ''' </summary>
     Sub ubah_stok(ByVal tgl As Date, ByVal kode As String, ByVal masuk As Integer, ByVal keluar As Integer)
         jalankan("INSERT IGNORE INTO " & tblstok & " SELECT @0, @1, s, 0, 0, s, CURTIME() FROM (SELECT IFNULL((SELECT stok_akhir FROM " & tblstok & _
                  " WHERE kode_barang=@1 AND tanggal_stok<@0 ORDER BY tanggal_stok DESC LIMIT 1), 0) AS s) awal", tgl.Date, kode)
         jalankan("UPDATE " & tblstok & " SET barang_masuk=barang_masuk+@2, barang_keluar=barang_keluar+@3, stok_akhir=stok_awal+barang_masuk-barang_keluar," & _
                  " jam_pembaharuan=CURTIME() WHERE tanggal_stok=@0 AND kode_barang=@1", tgl.Date, kode, masuk, keluar)
+        jalankan("UPDATE " & tblstok & " SET stok_awal=stok_awal+@2-@3, stok_akhir=stok_akhir+@2-@3 WHERE tanggal_stok>@0 AND kode_barang=@1", tgl.Date, kode, masuk, keluar)
     End Sub
 
     ''' <summary>

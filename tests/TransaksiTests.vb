@@ -22,6 +22,12 @@ Public Class TransaksiTests
             .ComboBox1.SelectedItem = "N001"
             .DateTimePicker1.Value = #12/2/2026#
             Assert.Equal({"B001", "B002"}, Kolom(.DataGridView1, 0))
+            ' Only the return quantity can be edited.
+            .DataGridView1.CurrentCell = .DataGridView1(3, 0)
+            Assert.False(.DataGridView1.BeginEdit(True))
+            .DataGridView1.CurrentCell = .DataGridView1(4, 0)
+            Assert.True(.DataGridView1.BeginEdit(True))
+            .DataGridView1.CancelEdit()
             .DataGridView1(4, 0).Value = 1
             Assert.Empty(Pesan(Sub() .Button1.PerformClick()))
         End With
@@ -42,7 +48,14 @@ Public Class TransaksiTests
             Assert.Equal({"No pembelian, supplier dan barang harus diisi"}, Pesan(Sub() .Button2.PerformClick()))
             .ComboBox2.SelectedItem = "B001"
             .TextBox4.Text = "1"
+            .TextBox5.Text = ""
             .Button1.PerformClick()
+            Assert.Empty(Kolom(.DataGridView1, 0))
+            .TextBox5.Text = "10000"
+            .Button1.PerformClick()
+            ' An added line is not edited in the grid, where its amount would stay behind.
+            .DataGridView1.CurrentCell = .DataGridView1(2, 0)
+            Assert.False(.DataGridView1.BeginEdit(True))
             .TextBox1.Text = "N001"
             Assert.Equal({"No pembelian sudah ada"}, Pesan(Sub() .Button2.PerformClick()))
         End With
@@ -69,6 +82,8 @@ Public Class TransaksiTests
             .Button1.PerformClick()
             .TextBox5.Text = "10"
             Assert.Equal(Format(36850D, "#,0.00"), .Label9.Text)
+            .DataGridView1.CurrentCell = .DataGridView1(2, 0)
+            Assert.False(.DataGridView1.BeginEdit(True))
             Tunggu(300)
             Assert.Empty(Pesan(Sub() .Button2.PerformClick()))
             Assert.Empty(Kolom(.DataGridView1, 0))
@@ -83,6 +98,9 @@ Public Class TransaksiTests
         F.FrmKasir.Button1.PerformClick()
         F.FrmKasir.Button2.PerformClick()
         Assert.Equal("J000002", Baris("SELECT MAX(no_jual) FROM tbljual"))
+        ' A purchase dated the day before moves today's stock too.
+        Beli("N001", Today.AddDays(-1))
+        Assert.Equal("3|0|2|1", Baris("SELECT stok_awal, barang_masuk, barang_keluar, stok_akhir FROM tblstok WHERE tanggal_stok=@0 AND kode_barang='B001'", Today))
     End Sub
 
     <Fact>
@@ -93,6 +111,12 @@ Public Class TransaksiTests
             Assert.Equal({"Kode barang tidak ada"}, Pesan(Sub() .Button1.PerformClick()))
             Assert.Equal({"Belum ada barang"}, Pesan(Sub() .Button2.PerformClick()))
         End With
+        ' With no customer left, the cashier opens and refuses the sale.
+        jalankan("DELETE FROM tblpelanggan")
+        F.FrmMenuUtama.KasirToolStripMenuItem.PerformClick()
+        F.FrmKasir.TextBox1.Text = "B001"
+        F.FrmKasir.Button1.PerformClick()
+        Assert.Equal({"Pelanggan harus diisi"}, Pesan(Sub() F.FrmKasir.Button2.PerformClick()))
         Assert.Equal("0", Baris("SELECT COUNT(*) FROM tbljual"))
     End Sub
 
