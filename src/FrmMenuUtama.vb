@@ -10,16 +10,16 @@ Public Class FrmMenuUtama
     ''' Hosts a form inside Panel2 in place of whatever was there. TopLevel must be False before the
     ''' Add, since a top-level form cannot be added to a control's Controls.
     ''' </summary>
-    Public Sub ambil_form(ByVal oxi As Form)
+    Public Sub ambil_form(ByVal frm As Form)
         Panel2.Controls.Clear()
-        oxi.TopLevel = False
-        Panel2.Controls.Add(oxi)
-        oxi.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-        oxi.Dock = DockStyle.Fill
-        oxi.Show()
+        frm.TopLevel = False
+        Panel2.Controls.Add(frm)
+        frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+        frm.Dock = DockStyle.Fill
+        frm.Show()
         ' The breadcrumb label takes the hosted form's caption, so any caption change must happen
         ' before this call.
-        Label1.Text = oxi.Text
+        Label1.Text = frm.Text
     End Sub
 
     ''' <summary>

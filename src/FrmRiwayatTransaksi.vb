@@ -3,7 +3,7 @@ Public Class FrmRiwayatTransaksi
     ''' <summary>
     ''' Shared row counter. Each loader that uses it resets it to 0 before reading.
     ''' </summary>
-    Dim i, s As Integer
+    Dim i As Integer
 
     ''' <summary>
     ''' Sets the progress bar's range to the row count of the given table. Each loader then sets
@@ -11,9 +11,9 @@ Public Class FrmRiwayatTransaksi
     ''' at least as many rows as the query that follows returns. An empty table gives Maximum 0, and
     ''' the read loop does not run.
     ''' </summary>
-    Sub cek_rc(ByVal qru As String)
+    Sub cek_rc(ByVal tbl As String)
         ProgressBar1.Value = 0
-        Call cari("SELECT COUNT(*) as jml_rc FROM " & qru)
+        Call cari("SELECT COUNT(*) as jml_rc FROM " & tbl)
         dr.Read()
         ProgressBar1.Maximum = dr("jml_rc")
         dr.Close()
@@ -154,9 +154,9 @@ Public Class FrmRiwayatTransaksi
     ''' Stores the mode as text in the hidden TextBox1 and hides every grid. The Refresh handler
     ''' then shows only the grids for that mode.
     ''' </summary>
-    Sub bukals(ByVal qq As Integer, ByVal ss As String)
-        Me.Text = ss
-        TextBox1.Text = qq
+    Sub bukals(ByVal mode As Integer, ByVal judul As String)
+        Me.Text = judul
+        TextBox1.Text = mode
         dg4.Rows.Clear()
         dg5.Rows.Clear()
         dg6.Rows.Clear()
