@@ -20,16 +20,16 @@ Public Class FrmRiwayatTransaksi
     End Sub
 
     Sub cariblnthn()
-        ' kambing is the month name and year shown to the user. kambing2 is a four-digit year, a
-        ' dash and a two-digit month. It goes into the hidden third column of dg8 and is later
+        ' bulan_tahun is the month name and year shown to the user. tahun_bulan is a four-digit year,
+        ' a dash and a two-digit month. It goes into the hidden third column of dg8 and is later
         ' used as a LIKE prefix on tanggal_jual.
-        Call cari("SELECT DISTINCT DATE_FORMAT(tanggal_jual,'%M %Y') AS kambing, DATE_FORMAT(tanggal_jual,'%Y-%m') AS kambing2 FROM " & tbljual)
+        Call cari("SELECT DISTINCT DATE_FORMAT(tanggal_jual,'%M %Y') AS bulan_tahun, DATE_FORMAT(tanggal_jual,'%Y-%m') AS tahun_bulan FROM " & tbljual)
         Dim i As Integer = 0
         Do While dr.Read = True
             dg8.RowCount = i + 1
             dg8(0, i).Value = dg8.RowCount
-            dg8(1, i).Value = dr("kambing")
-            dg8(2, i).Value = dr("kambing2")
+            dg8(1, i).Value = dr("bulan_tahun")
+            dg8(2, i).Value = dr("tahun_bulan")
             i = i + 1
         Loop
         dr.Close()
