@@ -180,16 +180,13 @@ Public Class FrmMenuUtama
     ''' </summary>
     Private Sub FrmMenuUtama_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
-        Dim cek As Boolean = True
-
         Select Case CheckBox1.Checked
 
             Case False
 
                 Me.ToolStripStatusLabel5.Text = "Tidak dapat menyimpan"
 
-            ' cek is True, so this branch is the checked case.
-            Case cek
+            Case True
 
                 Me.ToolStripStatusLabel5.Text = "Dapat Menyimpan"
 

@@ -252,7 +252,6 @@ Public Class FrmRiwayatTransaksi
     ''' key is read.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim dtp As New DateTimePicker
         Try
             FrmLaporan.TextBox2.Text = "1"
             If TextBox1.Text = 1 Then
@@ -260,18 +259,14 @@ Public Class FrmRiwayatTransaksi
             ElseIf TextBox1.Text = 2 Then
                 FrmLaporan.TextBox1.Text = dg2(1, dg2.CurrentCell.RowIndex).Value
             ElseIf TextBox1.Text = 3 Then
-                dtp.Value = CDate(dg3(1, dg3.CurrentRow.Index).Value)
-                FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "MMM-yy")
+                FrmLaporan.TextBox1.Text = Format(CDate(dg3(1, dg3.CurrentRow.Index).Value), "MMM-yy")
             ElseIf TextBox1.Text = 4 Then
-                dtp.Value = CDate(dg7(1, dg7.CurrentRow.Index).Value)
-                FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "dd-MMM-yy")
+                FrmLaporan.TextBox1.Text = Format(CDate(dg7(1, dg7.CurrentRow.Index).Value), "dd-MMM-yy")
             ElseIf TextBox1.Text = 5 Then
-                dtp.Value = CDate(dg7(1, dg7.CurrentRow.Index).Value)
-                FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "dd-MMM-yy")
+                FrmLaporan.TextBox1.Text = Format(CDate(dg7(1, dg7.CurrentRow.Index).Value), "dd-MMM-yy")
             ElseIf TextBox1.Text = 6 Then
                 If RadioButton1.Checked = True Then
-                    dtp.Value = CDate(dg8(2, dg8.CurrentRow.Index).Value)
-                    FrmLaporan.TextBox1.Text = Format(dtp.Value.Date, "MMM-yy")
+                    FrmLaporan.TextBox1.Text = Format(CDate(dg8(2, dg8.CurrentRow.Index).Value), "MMM-yy")
                 Else
                     FrmLaporan.TextBox1.Text = dg9(1, dg9.CurrentRow.Index).Value
                 End If
