@@ -36,7 +36,7 @@ Partial Class FrmMenuUtama
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KasirToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KeluarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MasterDataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DataBarangToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DataSupplierToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DataPegawaiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -50,9 +50,9 @@ Partial Class FrmMenuUtama
         Me.PembelianBarangToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PengembalianBarangToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InformasiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PenjualanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StokToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TransaksiToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PenjualanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HarianToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BulananToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReturToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -140,7 +140,7 @@ Partial Class FrmMenuUtama
         '
         Me.MenuStrip1.BackColor = System.Drawing.SystemColors.ControlLightLight
         Me.MenuStrip1.Font = New System.Drawing.Font("Segoe UI", 10.0!)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.MenuToolStripMenuItem, Me.TransaksiToolStripMenuItem, Me.InformasiToolStripMenuItem, Me.UserToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.MasterDataToolStripMenuItem, Me.TransaksiToolStripMenuItem, Me.InformasiToolStripMenuItem, Me.UserToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1255, 27)
@@ -166,12 +166,12 @@ Partial Class FrmMenuUtama
         Me.KeluarToolStripMenuItem.Size = New System.Drawing.Size(116, 24)
         Me.KeluarToolStripMenuItem.Text = "Keluar"
         '
-        'MenuToolStripMenuItem
+        'MasterDataToolStripMenuItem
         '
-        Me.MenuToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DataBarangToolStripMenuItem, Me.DataSupplierToolStripMenuItem, Me.DataPegawaiToolStripMenuItem, Me.DataPelangganToolStripMenuItem, Me.DataPendukungToolStripMenuItem})
-        Me.MenuToolStripMenuItem.Name = "MenuToolStripMenuItem"
-        Me.MenuToolStripMenuItem.Size = New System.Drawing.Size(97, 23)
-        Me.MenuToolStripMenuItem.Text = "Master Data"
+        Me.MasterDataToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DataBarangToolStripMenuItem, Me.DataSupplierToolStripMenuItem, Me.DataPegawaiToolStripMenuItem, Me.DataPelangganToolStripMenuItem, Me.DataPendukungToolStripMenuItem})
+        Me.MasterDataToolStripMenuItem.Name = "MasterDataToolStripMenuItem"
+        Me.MasterDataToolStripMenuItem.Size = New System.Drawing.Size(97, 23)
+        Me.MasterDataToolStripMenuItem.Text = "Master Data"
         '
         'DataBarangToolStripMenuItem
         '
@@ -249,16 +249,16 @@ Partial Class FrmMenuUtama
         '
         'InformasiToolStripMenuItem
         '
-        Me.InformasiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PenjualanToolStripMenuItem, Me.StokToolStripMenuItem, Me.TransaksiToolStripMenuItem1, Me.ReturToolStripMenuItem, Me.PembelianToolStripMenuItem})
+        Me.InformasiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KasToolStripMenuItem, Me.StokToolStripMenuItem, Me.PenjualanToolStripMenuItem, Me.ReturToolStripMenuItem, Me.PembelianToolStripMenuItem})
         Me.InformasiToolStripMenuItem.Name = "InformasiToolStripMenuItem"
         Me.InformasiToolStripMenuItem.Size = New System.Drawing.Size(71, 23)
         Me.InformasiToolStripMenuItem.Text = "Laporan"
         '
-        'PenjualanToolStripMenuItem
+        'KasToolStripMenuItem
         '
-        Me.PenjualanToolStripMenuItem.Name = "PenjualanToolStripMenuItem"
-        Me.PenjualanToolStripMenuItem.Size = New System.Drawing.Size(140, 24)
-        Me.PenjualanToolStripMenuItem.Text = "Kas"
+        Me.KasToolStripMenuItem.Name = "KasToolStripMenuItem"
+        Me.KasToolStripMenuItem.Size = New System.Drawing.Size(140, 24)
+        Me.KasToolStripMenuItem.Text = "Kas"
         '
         'StokToolStripMenuItem
         '
@@ -266,12 +266,12 @@ Partial Class FrmMenuUtama
         Me.StokToolStripMenuItem.Size = New System.Drawing.Size(140, 24)
         Me.StokToolStripMenuItem.Text = "Stok"
         '
-        'TransaksiToolStripMenuItem1
+        'PenjualanToolStripMenuItem
         '
-        Me.TransaksiToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HarianToolStripMenuItem, Me.BulananToolStripMenuItem})
-        Me.TransaksiToolStripMenuItem1.Name = "TransaksiToolStripMenuItem1"
-        Me.TransaksiToolStripMenuItem1.Size = New System.Drawing.Size(140, 24)
-        Me.TransaksiToolStripMenuItem1.Text = "Penjualan"
+        Me.PenjualanToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HarianToolStripMenuItem, Me.BulananToolStripMenuItem})
+        Me.PenjualanToolStripMenuItem.Name = "PenjualanToolStripMenuItem"
+        Me.PenjualanToolStripMenuItem.Size = New System.Drawing.Size(140, 24)
+        Me.PenjualanToolStripMenuItem.Text = "Penjualan"
         '
         'HarianToolStripMenuItem
         '
@@ -432,7 +432,7 @@ Partial Class FrmMenuUtama
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MasterDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TransaksiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DataBarangToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DataSupplierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -449,11 +449,11 @@ Partial Class FrmMenuUtama
     Friend WithEvents KeluarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KasirToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InformasiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PenjualanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StokToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TambahPenggunaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TransaksiToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PenjualanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReturToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PembelianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
