@@ -1,10 +1,6 @@
-#Region "Imports"
 Imports System.Net
-#End Region
 
 Public Class FrmMenuUtama
-
-#Region "Variabels"
 
     ''' <summary>
     ''' Hosts a form inside Panel2 in place of whatever was there. TopLevel must be False before the
@@ -224,5 +220,5 @@ Public Class FrmMenuUtama
         ambil_form(FrmRiwayatTransaksi)
 
     End Sub
-#End Region
+
 End Class
